@@ -23,7 +23,7 @@ Public Class frmMainTests
     <Fact>
     Sub Start_OpensWithIconAndEmptyList()
         Assert.Equal("To Do List", Form.Text)
-        Assert.Equal(16, Form.Icon.Width)
+        Assert.Equal(Drawing.Color.White.ToArgb, Form.Icon.ToBitmap.GetPixel(8, 8).ToArgb)
         Assert.Empty(Items)
         Assert.Equal("0 Tasks", Form.lblTasks.Text)
     End Sub

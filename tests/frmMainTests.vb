@@ -23,6 +23,7 @@ Public Class frmMainTests
     <Fact>
     Sub Start_OpensWithIconAndEmptyList()
         Assert.Equal("To Do List", Form.Text)
+        ' The icon read from the resources is the blank white placeholder, not Mono's default.
         Assert.Equal(Drawing.Color.White.ToArgb, Form.Icon.ToBitmap.GetPixel(8, 8).ToArgb)
         Assert.Empty(Items)
         Assert.Equal("0 Tasks", Form.lblTasks.Text)

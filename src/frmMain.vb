@@ -61,8 +61,8 @@ Public Class frmMain
         If lstTasks.Items.Count > 0 Then
             Alert = MsgBox("The List is not Empty, Do you Want to Save the List Before Exit the Program?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Warning")
             If Alert = MsgBoxResult.Yes Then
-                Export()
-                End
+                ' A cancelled save returns to the list rather than ending without it.
+                If Export() Then End
             Else
                 End
             End If
@@ -73,6 +73,8 @@ Public Class frmMain
 
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ProgramEnd()
+        ' ProgramEnd returns only when the save was cancelled, so the window stays open.
+        e.Cancel = True
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -127,7 +129,7 @@ Public Class frmMain
         llblBlog.Top = lstTasks.Height + 130
     End Sub
 
-    Sub Export()
+    Function Export() As Boolean
         Dim FileInfo As String
         Dim Counter As Integer
 
@@ -149,8 +151,10 @@ Public Class frmMain
                 MsgBox("Your Tasks has been Exported Successfully!", MsgBoxStyle.Information, "Success!")
                 Exp = 0
             End If
+            Return True
         End If
-    End Sub
+        Return False
+    End Function
 
     Private Sub cmdExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExport.Click
         Export()

@@ -7,6 +7,13 @@ Module Dialogs
     ''' Open. A dialog left without an answer is closed. Returns the dialogs' titles in turn.
     ''' </summary>
     Function Click(ByVal Button As Button, ByVal ParamArray Answers As String()) As List(Of String)
+        Return Answer(AddressOf Button.PerformClick, Answers)
+    End Function
+
+    ''' <summary>
+    ''' Runs Act and answers its modal dialogs as Click does.
+    ''' </summary>
+    Function Answer(ByVal Act As Action, ByVal ParamArray Answers As String()) As List(Of String)
         Dim Pending As New Queue(Of String)(Answers)
         Dim Titles As New List(Of String)
         Dim Answered As Form = Nothing
@@ -29,7 +36,7 @@ Module Dialogs
                 End If
             End Sub
         Clock.Start()
-        Button.PerformClick()
+        Act()
         Clock.Stop()
         Return Titles
     End Function

@@ -137,6 +137,17 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
+    Sub Exit_CancelledSaveKeepsTheProgramAndList()
+        Add("Buy milk")
+
+        ' Yes to saving, then Cancel in the save dialog, from the Exit button and the window's close.
+        Assert.Equal({"Warning", "Tasks Export"}, Click(Form.cmdExit, "Yes", "Cancel"))
+        Assert.Equal({"Warning", "Tasks Export"}, Answer(AddressOf Form.Close, "Yes", "Cancel"))
+        Assert.True(Form.Visible)
+        Assert.Equal({"Buy milk"}, Items)
+    End Sub
+
+    <Fact>
     Sub About_OpensAboutWindowAndOKClosesIt()
         Form.cmdAbout.PerformClick()
         Dim About = Application.OpenForms.OfType(Of frmAbout).Single

@@ -29,13 +29,13 @@ Public Class frmMain
                     Timestamp = TimeString
                     lstTasks.Items.Add(Timestamp & " | " & txtTask.Text)
                     txtTask.Clear()
-                        txtTask.Focus()
+                    txtTask.Focus()
                     Tasks = Tasks + 1
                     lblTasks.Text = Tasks & " Tasks"
                 Else
                     lstTasks.Items.Add(txtTask.Text)
                     txtTask.Clear()
-                        txtTask.Focus()
+                    txtTask.Focus()
                     Tasks = Tasks + 1
                     lblTasks.Text = Tasks & " Tasks"
                 End If

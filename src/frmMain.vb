@@ -6,7 +6,6 @@ Public Class frmMain
     Dim Exp As Integer
 
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
-        Dim Timestamp As String
         ' Only the exact text of a command is treated as one, and the text is never added as a
         ' task.
         Select Case txtTask.Text
@@ -26,8 +25,7 @@ Public Class frmMain
                 If chkTimestamp.Checked = True Then
                     ' TimeString gives 24-hour "HH:mm:ss", so an entry looks like "14:05:09 | Buy
                     ' milk".
-                    Timestamp = TimeString
-                    lstTasks.Items.Add(Timestamp & " | " & txtTask.Text)
+                    lstTasks.Items.Add(TimeString & " | " & txtTask.Text)
                     txtTask.Clear()
                     txtTask.Focus()
                     Tasks = Tasks + 1
@@ -130,7 +128,6 @@ Public Class frmMain
     End Sub
 
     Function Export() As Boolean
-        Dim FileInfo As String
         Dim Counter As Integer
 
         ExportTasks.Filter = "Text files (*.txt)|*.txt"
@@ -140,8 +137,7 @@ Public Class frmMain
             ' it before returning. Output mode overwrites any existing file.
             FileOpen(1, ExportTasks.FileName, OpenMode.Output)
             For Counter = 0 To lstTasks.Items.Count - 1
-                FileInfo = lstTasks.Items.Item(Counter).ToString
-                PrintLine(1, FileInfo)
+                PrintLine(1, lstTasks.Items.Item(Counter).ToString)
             Next
             FileClose(1)
 
@@ -161,8 +157,6 @@ Public Class frmMain
     End Sub
 
     Sub Import()
-        Dim TaskLine As String
-
         ImportTasks.Filter = "Text files (*.txt)|*.txt"
 
         If ImportTasks.ShowDialog() = DialogResult.OK AndAlso ImportTasks.FileName <> "" Then
@@ -170,8 +164,7 @@ Public Class frmMain
             ' Each line becomes one task appended to the current list. The counter is then taken
             ' from the item count, not incremented.
             Do While Not EOF(1)
-                TaskLine = LineInput(1)
-                lstTasks.Items.Add(TaskLine)
+                lstTasks.Items.Add(LineInput(1))
             Loop
             FileClose(1)
             Tasks = lstTasks.Items.Count
